@@ -10,6 +10,14 @@ Partial Public Class Form1
         ' The analysis button starts disabled every time the form loads, and nothing in this
         ' method turns it back on.
         btnRunAnalysis.Enabled = False
+
+        ' Threshold (action) line y = k / x through (0.315, 0.315), for x from 0.1 to 1.0 in steps
+        ' of 0.01. Slot 0 stays unused, like every array here.
+        ReDim xfun(91), yfun(91)
+        For i As Integer = 1 To 91
+            xfun(i) = (i + 9) / 100
+            yfun(i) = 0.315 * 0.315 / xfun(i)
+        Next
     End Sub
 
     Private Sub txtN_TextChanged(sender As Object, e As EventArgs)
