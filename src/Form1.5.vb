@@ -151,7 +151,7 @@ Partial Public Class Form1
     ''' total field count becomes N.
     ''' </summary>
     Private Sub btnLoadPleasure_Click(sender As Object, e As EventArgs) Handles btnLoadPleasure.Click
-        ' Room for 100001 fields. Values are stored as the strings read from the file.
+        ' Room for 100000 fields, at indexes 1 to 100000. Values are stored as numbers.
         Dim elements2(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -166,8 +166,8 @@ Partial Public Class Form1
                         ' message is shown and reading continues with the next line.
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            ' Fields fill from index 0 in file order, row after row.
-                            elements2(a) = cValue
+                            ' Fields fill from index 1 in file order, row after row.
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -233,7 +233,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            elements2(a) = cValue
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -290,7 +290,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            elements2(a) = cValue
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -389,7 +389,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            elements2(a) = cValue
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -428,7 +428,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            elements2(a) = cValue
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -464,7 +464,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            elements2(a) = cValue
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -666,7 +666,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            elements2(a) = cValue
+                            elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException

@@ -2,8 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub btnLoadRout_Click(sender As Object, e As EventArgs) Handles btnLoadRout.Click
-        ' Holds indexes 0 to 100000. Every field of every row goes to the next slot, so row breaks
-        ' are lost and i ends as the total field count.
+        ' Holds indexes 0 to 100000, and slot 0 stays unused. Every field of every row goes to the
+        ' next slot as a number, so row breaks are lost and i ends as the total field count.
         Dim aTempAxis(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -16,7 +16,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            aTempAxis(i) = currentField
+                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -31,7 +31,7 @@ Partial Public Class Form1
         ' If the dialog is cancelled or no field is read, the form is left unchanged and the
         ' buttons stay enabled.
         If i > 0 Then
-            ' The stored array keeps all 100001 slots, whatever the count. Slots from i onward are
+            ' The stored array keeps all 100001 slots, whatever the count. Slots after i are
             ' Nothing.
             gaRout = aTempAxis
             txtN.Text = CStr(i)
@@ -60,7 +60,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            aTempAxis(i) = currentField
+                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -94,7 +94,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            aTempAxis(i) = currentField
+                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -128,7 +128,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            aTempAxis(i) = currentField
+                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -162,7 +162,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            aTempAxis(i) = currentField
+                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
