@@ -1,16 +1,8 @@
 Imports Persuasivo
 
-''' <summary>
-''' Six people whose motivation and ability sums are set here: person 1 is a Spark, person 2 a
-''' Facilitator, and persons 3 to 5 meet one half of each rule.
-''' </summary>
 Public Class AnalysisTests
 
-    Shared ReadOnly Pleasure As Double() = {-1, 1, 0, 0.2, 0.4, -0.2}
-    Shared ReadOnly Time As Double() = {1, -1.5, 0.3, 0, 0.6, 0.5}
-    ' Harmonic means and deviations of those scores, and the cut-offs they give.
-    Const HarmeanM As Double = 0.46887400153556885
-    Const HarmeanA As Double = 0.43649922006893527
+    ' The cut-offs that the six people's scores give: each harmonic mean less one deviation.
     Const SparkCutoff As Double = 0.3197439056749016
     Const FacilitatorCutoff As Double = 0.23127283667783774
 

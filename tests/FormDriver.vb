@@ -8,6 +8,14 @@ Imports Persuasivo
 ''' </summary>
 Module FormDriver
 
+    ' Six people whose motivation and ability sums the tests set: person 1 is a Spark, person 2 a
+    ' Facilitator, and persons 3 to 5 meet one half of each rule. Then the harmonic means of their
+    ' scores.
+    Public ReadOnly Pleasure As Double() = {-1, 1, 0, 0.2, 0.4, -0.2}
+    Public ReadOnly Time As Double() = {1, -1.5, 0.3, 0, 0.6, 0.5}
+    Public Const HarmeanM As Double = 0.46887400153556885
+    Public Const HarmeanA As Double = 0.43649922006893527
+
     Function Open() As Form1
         Dim form As New Form1()
         form.Show()

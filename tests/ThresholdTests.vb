@@ -6,10 +6,6 @@ Imports Persuasivo
 ''' </summary>
 Public Class ThresholdTests
 
-    Shared ReadOnly Pleasure As Double() = {-1, 1, 0, 0.2, 0.4, -0.2}
-    Shared ReadOnly Time As Double() = {1, -1.5, 0.3, 0, 0.6, 0.5}
-    Const HarmeanM As Double = 0.46887400153556885
-    Const HarmeanA As Double = 0.43649922006893527
     ' The harmonic mean of motivation once pleasure weighs 50 % more.
     Const WeightedHarmeanM As Double = 0.4182843845787138
 
