@@ -92,6 +92,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                                           CSng(area.Bottom - (p.YValues(0) - y0) / (y1 - y0) * area.Height))
         End Function
 
+        Private Shared Function ColourOf(s As Series) As Color
+            Return If(s.Color.IsEmpty, Color.SteelBlue, s.Color)
+        End Function
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g = e.Graphics
@@ -105,7 +109,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim bars = Series.Where(Function(s) s.ChartType = SeriesChartType.Bar).ToList()
             Dim barMax = Math.Max(1, bars.SelectMany(Function(s) s.Points).Select(Function(p) p.YValues(0)).DefaultIfEmpty(0).Max())
             For Each s In Series
-                Dim colour = If(s.Color.IsEmpty, Color.SteelBlue, s.Color)
+                Dim colour = ColourOf(s)
                 Select Case s.ChartType
                     Case SeriesChartType.Point
                         For Each p In s.Points
@@ -136,7 +140,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim row = 0
             For Each s In Legended()
                 Dim top = area.Top + row * 20
-                Using brush As New SolidBrush(If(s.Color.IsEmpty, Color.SteelBlue, s.Color))
+                Using brush As New SolidBrush(ColourOf(s))
                     g.FillRectangle(brush, area.Right + 10, top + 3, 12, 12)
                 End Using
                 g.DrawString(If(s.LegendText = "", s.Name, s.LegendText), Font, Brushes.Black, area.Right + 26, top)
@@ -211,16 +215,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
             MyBase.InsertItem(index, item)
-            owner.Chart?.Invalidate()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As DataPoint)
-            MyBase.SetItem(index, item)
-            owner.Chart?.Invalidate()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
             owner.Chart?.Invalidate()
         End Sub
 
