@@ -127,8 +127,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Recomputes both counts and redraws chartBar. Its points are cleared first, so repeated calls
-    ''' from the slider replace the bars instead of stacking them.
+    ''' Recomputes both counts from the slider-weighted mTempAxis and aTempAxis and redraws
+    ''' chartBar. Its points are cleared first, so repeated calls from the slider replace the bars
+    ''' instead of stacking them.
     ''' </summary>
     Sub plotTrigger()
 
@@ -137,8 +138,8 @@ Partial Public Class Form1
         Dim harmTotMaxis As Double = 0
 
         For y As Double = 1 To nObs
-            harmTotMaxis = harmTotMaxis + 1 / mAxis(y)
-            harmTotAxis = harmTotAxis + 1 / aAxis(y)
+            harmTotMaxis = harmTotMaxis + 1 / mTempAxis(y)
+            harmTotAxis = harmTotAxis + 1 / aTempAxis(y)
         Next
 
         harmeanA = nObs / harmTotAxis
@@ -150,22 +151,22 @@ Partial Public Class Form1
 
         varM = 0
         For x As Double = 1 To nObs
-            varM = varM + (mAxis(x) - harmeanM) ^ 2
+            varM = varM + (mTempAxis(x) - harmeanM) ^ 2
         Next
         stdM = Math.Sqrt(varM / nObs)
 
         varA = 0
         For x As Double = 1 To nObs
-            varA = varA + (aAxis(x) - harmeanA) ^ 2
+            varA = varA + (aTempAxis(x) - harmeanA) ^ 2
         Next
         stdA = Math.Sqrt(varA / nObs)
 
         Dim trgm(nObs), trga(nObs) As Object
 
         For x As Double = 1 To nObs
-            If mAxis(x) <= (harmeanM - stdM) And aAxis(x) >= harmeanA Then
-                trgm(x) = mAxis(x)
-                trga(x) = aAxis(x)
+            If mTempAxis(x) <= (harmeanM - stdM) And aTempAxis(x) >= harmeanA Then
+                trgm(x) = mTempAxis(x)
+                trga(x) = aTempAxis(x)
             End If
         Next
 
@@ -180,9 +181,9 @@ Partial Public Class Form1
         Dim trgmf(nObs), trgaf(nObs) As Object
 
         For x As Double = 1 To nObs
-            If mAxis(x) >= harmeanM And aAxis(x) <= (harmeanA - stdA) Then
-                trgmf(x) = mAxis(x)
-                trgaf(x) = aAxis(x)
+            If mTempAxis(x) >= harmeanM And aTempAxis(x) <= (harmeanA - stdA) Then
+                trgmf(x) = mTempAxis(x)
+                trgaf(x) = aTempAxis(x)
             End If
         Next
 

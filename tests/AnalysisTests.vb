@@ -32,9 +32,12 @@ Public Class AnalysisTests
     <Fact>
     Sub Sliders_ReplotWithWeightedScores()
         Using form = Analysed(Pleasure, Time)
-            form.sliPleasure.Value = 50
+            form.sliPleasure.Value = 100
             Raise(form.sliPleasure, "OnScroll", EventArgs.Empty)
-            Assert.Equal("50 %", form.lblsliPleasure.Text)
+            Assert.Equal("100 %", form.lblsliPleasure.Text)
+            ' Doubled pleasure lifts person 1 above the Spark cut-off.
+            Assert.Equal("0 Spark", form.chartBar.Series("Series1").LegendText)
+            Assert.Equal("1 Facilitator", form.chartBar.Series("Series2").LegendText)
             form.sliTime.Value = 20
             Raise(form.sliTime, "OnScroll", EventArgs.Empty)
             Assert.Equal("20 %", form.lblsliTime.Text)
@@ -43,7 +46,7 @@ Public Class AnalysisTests
             Assert.Equal(6, points.Count)
             For x = 0 To 5
                 Assert.Equal(Logistic(1.2 * Time(x)), points(x).XValue, 12)
-                Assert.Equal(Logistic(1.5 * Pleasure(x)), points(x).YValues(0), 12)
+                Assert.Equal(Logistic(2 * Pleasure(x)), points(x).YValues(0), 12)
             Next
         End Using
     End Sub
