@@ -247,7 +247,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txtN_Leave(sender As Object, e As EventArgs) Handles txtN.Leave
-        nObs = Convert.ToDouble(txtN.Text)
+        ' Text that is not a number sets nObs to 0, which the estimate buttons refuse.
+        Double.TryParse(txtN.Text, nObs)
     End Sub
 
     Private Sub btnFullM_Click(sender As Object, e As EventArgs) Handles btnFullM.Click

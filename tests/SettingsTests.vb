@@ -31,6 +31,10 @@ Public Class SettingsTests
     <Fact>
     Sub Estimate_WithoutN_SaysSoAndChangesNothing()
         Using form = Open()
+            ' An N box left empty counts as no N, even after a number.
+            SetN(form, 4)
+            form.txtN.Text = ""
+            Raise(form.txtN, "OnLeave", EventArgs.Empty)
             Dim message As String = Nothing
             ClickAnswering(form.btnestTime, Sub(box)
                                                 message = MessageOf(box)
