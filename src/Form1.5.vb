@@ -151,7 +151,8 @@ Partial Public Class Form1
     ''' total field count becomes N.
     ''' </summary>
     Private Sub btnLoadPleasure_Click(sender As Object, e As EventArgs) Handles btnLoadPleasure.Click
-        ' Room for 100000 fields, at indexes 1 to 100000. Values are stored as numbers.
+        ' Room for 100000 fields, at indexes 1 to 100000, doubled whenever it is full. Values are
+        ' stored as numbers.
         Dim elements2(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -167,6 +168,7 @@ Partial Public Class Form1
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
                             ' Fields fill from index 1 in file order, row after row.
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
@@ -233,6 +235,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
@@ -290,6 +293,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
@@ -389,6 +393,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
@@ -428,6 +433,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
@@ -464,6 +470,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
@@ -666,6 +673,7 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
+                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
                             elements2(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next

@@ -2,8 +2,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub btnLoadRout_Click(sender As Object, e As EventArgs) Handles btnLoadRout.Click
-        ' Holds indexes 0 to 100000, and slot 0 stays unused. Every field of every row goes to the
-        ' next slot as a number, so row breaks are lost and i ends as the total field count.
+        ' Holds indexes 0 to 100000, doubled whenever it is full, and slot 0 stays unused. Every
+        ' field of every row goes to the next slot as a number, so row breaks are lost and i ends as
+        ' the total field count.
         Dim aTempAxis(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -16,6 +17,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
+                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
                             aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
@@ -31,8 +33,8 @@ Partial Public Class Form1
         ' If the dialog is cancelled or no field is read, the form is left unchanged and the
         ' buttons stay enabled.
         If i > 0 Then
-            ' The stored array keeps all 100001 slots, whatever the count. Slots after i are
-            ' Nothing.
+            ' The stored array keeps all its slots (100001 or more), whatever the count. Slots after i
+            ' are Nothing.
             gaRout = aTempAxis
             txtN.Text = CStr(i)
 
@@ -60,6 +62,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
+                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
                             aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
@@ -94,6 +97,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
+                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
                             aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
@@ -128,6 +132,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
+                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
                             aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
@@ -162,6 +167,7 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
+                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
                             aTempAxis(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next

@@ -13,6 +13,16 @@ Public Class LoadTests
             Assert.False(form.btnLoadPleasure.Enabled)
             Assert.False(form.btnestPleasure.Enabled)
         End Using
+
+        ' Past the first 100000 values, in both files of loaders.
+        Dim many = String.Join(vbLf, Enumerable.Range(1, 100001))
+        Using form = Open()
+            LoadCsv(form.btnLoadPleasure, many)
+            LoadCsv(form.btnLoadRout, many)
+            Assert.Equal("100001", form.txtN.Text)
+            Assert.Equal(100001.0, form.gmPleasure(100001))
+            Assert.Equal(100001.0, form.gaRout(100001))
+        End Using
     End Sub
 
     <Fact>
