@@ -66,10 +66,11 @@ Partial Public Class Form1
         Try
 
 
-            ' When the click is not on a point, PointIndex is -1 and this indexer throws
-            ' ArgumentOutOfRangeException. That is handled below by clearing the highlight.
-            Dim auxAbil As Double = Chart1.Series("Series1").Points(hti.PointIndex).XValue
-            Dim auxMotiv As Double = Chart1.Series("Series1").Points(hti.PointIndex).YValues(0)
+            ' The index is read in the series that was hit, which is the highlight in Series7 when
+            ' it is clicked again. When the click is not on a point, Series is Nothing and this
+            ' throws NullReferenceException. That is handled below by clearing the highlight.
+            Dim auxAbil As Double = hti.Series.Points(hti.PointIndex).XValue
+            Dim auxMotiv As Double = hti.Series.Points(hti.PointIndex).YValues(0)
 
             ' Series7 holds only the current selection, and clearing it first drops the previous
             ' one.

@@ -74,8 +74,9 @@ Public Class AnalysisTests
     Sub ClickOnAPoint_FillsIndividualAnalysis()
         Using form = Analysed(Pleasure, Time)
             Dim expected = {"Spark", "Facilitator", "Not Available"}
+            Dim pixel As Point
             For x = 0 To 2
-                Dim pixel = PixelOf(form.Chart1, x)
+                pixel = PixelOf(form.Chart1, x)
                 Raise(form.Chart1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, pixel.X, pixel.Y, 0))
                 Assert.Equal(CStr(x + 1), form.txtusrID.Text)
                 Assert.Equal(CStr(Math.Round(Logistic(Pleasure(x)), 2)), form.lblmotiv.Text)
@@ -83,6 +84,10 @@ Public Class AnalysisTests
                 Assert.Equal(expected(x), form.lblTriggertype.Text)
                 Assert.Equal(1, form.Chart1.Series("Series7").Points.Count)
             Next
+
+            ' A second click lands on the highlight of person 3, which stands for the same person.
+            Raise(form.Chart1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, pixel.X, pixel.Y, 0))
+            Assert.Equal("3", form.txtusrID.Text)
 
             Raise(form.Chart1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
             Assert.Empty(form.Chart1.Series("Series7").Points)

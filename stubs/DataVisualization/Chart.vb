@@ -46,7 +46,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         ''' <summary>
-        ''' The index of the point drawn under (x, y), topmost series first; -1 where there is none.
+        ''' The series and index of the point drawn under (x, y), topmost series first; Nothing and -1
+        ''' where there is none.
         ''' </summary>
         Public Function HitTest(x As Integer, y As Integer) As HitTestResult
             Dim map = Mapping()
@@ -55,7 +56,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                     For k = Series(i).Points.Count - 1 To 0 Step -1
                         Dim p As PointF = map(Series(i).Points(k))
                         If Math.Abs(p.X - x) <= Series(i).MarkerSize / 2 + 2 And Math.Abs(p.Y - y) <= Series(i).MarkerSize / 2 + 2 Then
-                            Return New HitTestResult With {.PointIndex = k}
+                            Return New HitTestResult With {.PointIndex = k, .Series = Series(i)}
                         End If
                     Next
                 End If
@@ -270,6 +271,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class HitTestResult
         Public Property PointIndex As Integer
+        Public Property Series As Series
     End Class
 
 End Namespace
