@@ -441,7 +441,7 @@ Partial Public Class Form1
 
             For i = 1 To xfun.Length - 1
 
-                Chart1.Series("Series2").Points.AddXY(xfun(i) + harmeanM - 0.315, yfun(i) + harmeanA - 0.315) 'hardcoded for testing
+                Chart1.Series("Series2").Points.AddXY(xfun(i) + harmeanA - 0.315, yfun(i) + harmeanM - 0.315) 'hardcoded for testing
 
             Next
         End If

@@ -218,9 +218,9 @@ Partial Public Class Form1
             ' The loop starts at 1, so point 0 of xfun and yfun is not drawn. yfun must be at
             ' least as long as xfun.
             For k As Integer = 1 To xfun.Length - 1
-                ' The harmonic mean of mTempAxis shifts the X values and that of aTempAxis shifts
-                ' the Y values, each minus the same 0.315.
-                Chart1.Series("Series8").Points.AddXY(xfun(k) + meanY1 - 0.315, yfun(k) + meanX1 - 0.315)
+                ' The harmonic mean of aTempAxis (ability, X) shifts the X values and that of
+                ' mTempAxis (motivation, Y) shifts the Y values, each minus the same 0.315.
+                Chart1.Series("Series8").Points.AddXY(xfun(k) + meanX1 - 0.315, yfun(k) + meanY1 - 0.315)
             Next
         End If
 

@@ -30,7 +30,7 @@ Public Class ThresholdTests
     Sub Dynamic_ShiftsTheCurveOntoTheHarmonicMeans()
         Using form = Analysed(Pleasure, Time)
             form.chkDyn.Checked = True
-            AssertCurve(form.Chart1.Series("Series2").Points, HarmeanM - 0.315, HarmeanA - 0.315)
+            AssertCurve(form.Chart1.Series("Series2").Points, HarmeanA - 0.315, HarmeanM - 0.315)
             form.chkDyn.Checked = False
             Assert.Empty(form.Chart1.Series("Series2").Points)
         End Using
@@ -40,10 +40,10 @@ Public Class ThresholdTests
     Sub Projection_FollowsTheSliders()
         Using form = Analysed(Pleasure, Time)
             form.chkProjection.Checked = True
-            AssertCurve(form.Chart1.Series("Series8").Points, HarmeanM - 0.315, HarmeanA - 0.315)
+            AssertCurve(form.Chart1.Series("Series8").Points, HarmeanA - 0.315, HarmeanM - 0.315)
             form.sliPleasure.Value = 50
             Raise(form.sliPleasure, "OnScroll", EventArgs.Empty)
-            AssertCurve(form.Chart1.Series("Series8").Points, WeightedHarmeanM - 0.315, HarmeanA - 0.315)
+            AssertCurve(form.Chart1.Series("Series8").Points, HarmeanA - 0.315, WeightedHarmeanM - 0.315)
         End Using
     End Sub
 
