@@ -5,7 +5,7 @@ Partial Public Class Form1
         ' Holds indexes 0 to 100000, doubled whenever it is full, and slot 0 stays unused. Every
         ' field of every row goes to the next slot as a number, so row breaks are lost and i ends as
         ' the total field count.
-        Dim aTempAxis(100000) As Object, i As Integer = 0
+        Dim elements(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim filesPath As String = OpenFileDialog1.FileName
@@ -17,8 +17,8 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
-                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
+                            If i = UBound(elements) Then ReDim Preserve elements(2 * i)
+                            elements(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -35,7 +35,7 @@ Partial Public Class Form1
         If i > 0 Then
             ' The stored array keeps all its slots (100001 or more), whatever the count. Slots after i
             ' are Nothing.
-            gaRout = aTempAxis
+            gaRout = elements
             txtN.Text = CStr(i)
 
             ' nObs and txtN always hold the count of the file loaded most recently, whichever
@@ -50,7 +50,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub btnLoadMeff_Click(sender As Object, e As EventArgs) Handles btnLoadMeff.Click
-        Dim aTempAxis(100000) As Object, i As Integer = 0
+        Dim elements(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim filesPath As String = OpenFileDialog1.FileName
@@ -62,8 +62,8 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
-                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
+                            If i = UBound(elements) Then ReDim Preserve elements(2 * i)
+                            elements(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -74,7 +74,7 @@ Partial Public Class Form1
             End Using
         End If
         If i > 0 Then
-            gaMeff = aTempAxis
+            gaMeff = elements
             txtN.Text = CStr(i)
             nObs = Convert.ToDouble(i)
             btnestMeff.Enabled = False
@@ -85,7 +85,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub btnLoadPeff_Click(sender As Object, e As EventArgs) Handles btnLoadPeff.Click
-        Dim aTempAxis(100000) As Object, i As Integer = 0
+        Dim elements(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim filesPath As String = OpenFileDialog1.FileName
@@ -97,8 +97,8 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
-                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
+                            If i = UBound(elements) Then ReDim Preserve elements(2 * i)
+                            elements(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -109,7 +109,7 @@ Partial Public Class Form1
             End Using
         End If
         If i > 0 Then
-            gaPeff = aTempAxis
+            gaPeff = elements
             txtN.Text = CStr(i)
             nObs = Convert.ToDouble(i)
             btnestPeff.Enabled = False
@@ -120,7 +120,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub btnLoadMoney_Click(sender As Object, e As EventArgs) Handles btnLoadMoney.Click
-        Dim aTempAxis(100000) As Object, i As Integer = 0
+        Dim elements(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim filesPath As String = OpenFileDialog1.FileName
@@ -132,8 +132,8 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
-                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
+                            If i = UBound(elements) Then ReDim Preserve elements(2 * i)
+                            elements(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -144,7 +144,7 @@ Partial Public Class Form1
             End Using
         End If
         If i > 0 Then
-            gaMoney = aTempAxis
+            gaMoney = elements
             txtN.Text = CStr(i)
             nObs = Convert.ToDouble(i)
             btnestMoney.Enabled = False
@@ -155,7 +155,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub btnLoadTime_Click(sender As Object, e As EventArgs) Handles btnLoadTime.Click
-        Dim aTempAxis(100000) As Object, i As Integer = 0
+        Dim elements(100000) As Object, i As Integer = 0
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim filesPath As String = OpenFileDialog1.FileName
@@ -167,8 +167,8 @@ Partial Public Class Form1
                         Dim currentRow As String() = MyReader.ReadFields()
                         Dim currentField As String
                         For Each currentField In currentRow
-                            If i = UBound(aTempAxis) Then ReDim Preserve aTempAxis(2 * i)
-                            aTempAxis(i + 1) = Convert.ToDouble(currentField)
+                            If i = UBound(elements) Then ReDim Preserve elements(2 * i)
+                            elements(i + 1) = Convert.ToDouble(currentField)
                             i = i + 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -179,7 +179,7 @@ Partial Public Class Form1
             End Using
         End If
         If i > 0 Then
-            gaTime = aTempAxis
+            gaTime = elements
             txtN.Text = CStr(i)
             nObs = Convert.ToDouble(i)
             btnestTime.Enabled = False

@@ -154,11 +154,11 @@ Partial Public Class Form1
     Private Sub btnLoadPleasure_Click(sender As Object, e As EventArgs) Handles btnLoadPleasure.Click
         ' Room for 100000 fields, at indexes 1 to 100000, doubled whenever it is full. Values are
         ' stored as numbers.
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -169,8 +169,8 @@ Partial Public Class Form1
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
                             ' Fields fill from index 1 in file order, row after row.
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -182,7 +182,7 @@ Partial Public Class Form1
         End If
         ' A cancelled dialog or an empty file leaves a at 0, so nothing is changed.
         If a > 0 Then
-            gmPleasure = elements2
+            gmPleasure = elements
             txtN.Text = a
             ' Overwrites nObs with this file's field count, replacing any N set earlier.
             nObs = Convert.ToDouble(a)
@@ -224,11 +224,11 @@ Partial Public Class Form1
     ''' Same as btnLoadPleasure_Click, but stores the fields into gmPain.
     ''' </summary>
     Private Sub btnLoadPain_Click(sender As Object, e As EventArgs) Handles btnLoadPain.Click
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -236,8 +236,8 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -248,7 +248,7 @@ Partial Public Class Form1
             End Using
         End If
         If a > 0 Then
-            gmPain = elements2
+            gmPain = elements
             txtN.Text = a
             nObs = Convert.ToDouble(a)
             btnestPain.Enabled = False
@@ -282,11 +282,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnLoadHope_Click(sender As Object, e As EventArgs) Handles btnLoadHope.Click
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -294,8 +294,8 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -306,7 +306,7 @@ Partial Public Class Form1
             End Using
         End If
         If a > 0 Then
-            gmHope = elements2
+            gmHope = elements
             txtN.Text = a
             nObs = Convert.ToDouble(a)
             btnestHope.Enabled = False
@@ -382,11 +382,11 @@ Partial Public Class Form1
 
 
     Private Sub btnLoadFear_Click(sender As Object, e As EventArgs) Handles btnLoadFear.Click
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -394,8 +394,8 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -406,7 +406,7 @@ Partial Public Class Form1
             End Using
         End If
         If a > 0 Then
-            gmFear = elements2
+            gmFear = elements
             txtN.Text = a
             nObs = Convert.ToDouble(a)
             btnestFear.Enabled = False
@@ -422,11 +422,11 @@ Partial Public Class Form1
     ''' Same as btnLoadPleasure_Click, but stores the fields into gmAcc.
     ''' </summary>
     Private Sub btnLoadAcc_Click(sender As Object, e As EventArgs) Handles btnLoadAcc.Click
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -434,8 +434,8 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -446,7 +446,7 @@ Partial Public Class Form1
             End Using
         End If
         If a > 0 Then
-            gmAcc = elements2
+            gmAcc = elements
             txtN.Text = a
             nObs = Convert.ToDouble(a)
             btnestAcc.Enabled = False
@@ -459,11 +459,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnLoadRej_Click(sender As Object, e As EventArgs) Handles btnLoadRej.Click
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -471,8 +471,8 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -483,7 +483,7 @@ Partial Public Class Form1
             End Using
         End If
         If a > 0 Then
-            gmRej = elements2
+            gmRej = elements
             txtN.Text = a
             nObs = Convert.ToDouble(a)
             btnestRej.Enabled = False
@@ -662,11 +662,11 @@ Partial Public Class Form1
     ''' Same as btnLoadPleasure_Click, but stores the fields into gaSocial and checks enableA.
     ''' </summary>
     Private Sub btnLoadSocial_Click(sender As Object, e As EventArgs) Handles btnLoadSocial.Click
-        Dim elements2(100000) As Object
+        Dim elements(100000) As Object
         Dim a As Integer = 0
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim UserBackupFile As String = OpenFileDialog1.FileName
-            Using textFileReader As New TextFieldParser(UserBackupFile)
+            Dim filesPath As String = OpenFileDialog1.FileName
+            Using textFileReader As New TextFieldParser(filesPath)
                 textFileReader.TextFieldType = FieldType.Delimited
                 textFileReader.SetDelimiters(",")
 
@@ -674,8 +674,8 @@ Partial Public Class Form1
                     Try
                         Dim currentLine As String() = textFileReader.ReadFields()
                         For Each cValue As String In currentLine
-                            If a = UBound(elements2) Then ReDim Preserve elements2(2 * a)
-                            elements2(a + 1) = Convert.ToDouble(cValue)
+                            If a = UBound(elements) Then ReDim Preserve elements(2 * a)
+                            elements(a + 1) = Convert.ToDouble(cValue)
                             a += 1
                         Next
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
@@ -686,7 +686,7 @@ Partial Public Class Form1
             End Using
         End If
         If a > 0 Then
-            gaSocial = elements2
+            gaSocial = elements
             txtN.Text = a
             nObs = Convert.ToDouble(a)
             btnestSocial.Enabled = False
