@@ -550,7 +550,7 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "Disclaimer and Risk Alert"
+#Region "Sliders"
 
     ''' <summary>
     ''' Reads every motivation slider, not only this one. Moving pleasure therefore applies the
