@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' ability axis.
     ''' </summary>
     Private Sub sliHope_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliHope.Scroll
-        lblsliHope.Text = Convert.ToString(sliHope.Value) + " " + "%"
+        lblsliHope.Text = Convert.ToString(sliHope.Value) + " %"
 
         Dim vTemp()
         ' Sized nObs + 1 because VB bounds are inclusive and the loops start at 1.
@@ -49,7 +49,7 @@ Partial Public Class Form1
     ''' motivation handlers.
     ''' </summary>
     Private Sub sliAcc_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliAcc.Scroll
-        lblsliAcc.Text = Convert.ToString(sliAcc.Value) + " " + "%"
+        lblsliAcc.Text = Convert.ToString(sliAcc.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -80,7 +80,7 @@ Partial Public Class Form1
     ''' Pain raises the subtracted term, so a higher value lowers every motivation score.
     ''' </summary>
     Private Sub sliPain_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliPain.Scroll
-        lblsliPain.Text = Convert.ToString(sliPain.Value) + " " + "%"
+        lblsliPain.Text = Convert.ToString(sliPain.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -111,7 +111,7 @@ Partial Public Class Form1
     ''' Fear is subtracted, like pain.
     ''' </summary>
     Private Sub sliFear_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliFear.Scroll
-        lblsliFear.Text = Convert.ToString(sliFear.Value) + " " + "%"
+        lblsliFear.Text = Convert.ToString(sliFear.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -142,7 +142,7 @@ Partial Public Class Form1
     ''' Rejection is subtracted, like pain.
     ''' </summary>
     Private Sub sliRej_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliRej.Scroll
-        lblsliRej.Text = Convert.ToString(sliRej.Value) + " " + "%"
+        lblsliRej.Text = Convert.ToString(sliRej.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -174,7 +174,7 @@ Partial Public Class Form1
     ''' axis.
     ''' </summary>
     Private Sub sliTime_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliTime.Scroll
-        lblsliTime.Text = Convert.ToString(sliTime.Value) + " " + "%"
+        lblsliTime.Text = Convert.ToString(sliTime.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -213,7 +213,7 @@ Partial Public Class Form1
     ''' ability handlers.
     ''' </summary>
     Private Sub sliMoney_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliMoney.Scroll
-        lblsliMoney.Text = Convert.ToString(sliMoney.Value) + " " + "%"
+        lblsliMoney.Text = Convert.ToString(sliMoney.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -242,7 +242,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub sliRout_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliRout.Scroll
-        lblsliRout.Text = Convert.ToString(sliRout.Value) + " " + "%"
+        lblsliRout.Text = Convert.ToString(sliRout.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -274,7 +274,7 @@ Partial Public Class Form1
     ''' Physical effort is subtracted, so raising it lowers ability.
     ''' </summary>
     Private Sub sliPeff_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliPeff.Scroll
-        lblsliPeff.Text = Convert.ToString(sliPeff.Value) + " " + "%"
+        lblsliPeff.Text = Convert.ToString(sliPeff.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
@@ -306,7 +306,7 @@ Partial Public Class Form1
     ''' Mental effort is subtracted, like physical effort.
     ''' </summary>
     Private Sub sliMeff_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliMeff.Scroll
-        lblsliMeff.Text = Convert.ToString(sliMeff.Value) + " " + "%"
+        lblsliMeff.Text = Convert.ToString(sliMeff.Value) + " %"
 
         Dim vTemp()
         ReDim vTemp(nObs)
