@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Private Sub btnLoadRout_Click(sender As Object, e As EventArgs) Handles btnLoadRout.Click
         ' Holds indexes 0 to 100000, doubled whenever it is full, and slot 0 stays unused. Every

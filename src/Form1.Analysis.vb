@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits Form
 
 #Region "Analysis"
 

@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents frmHeader As System.Windows.Forms.PictureBox
     Friend WithEvents Label27 As System.Windows.Forms.Label

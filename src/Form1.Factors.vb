@@ -5,7 +5,6 @@ Imports System.Math
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Recomputes every person's ability score from the six ability factors and the current slider

@@ -1,6 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     'Richiesto da Progettazione Windows Form
     'Required by the Windows Form Designer
